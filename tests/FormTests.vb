@@ -1,5 +1,3 @@
-Imports Microsoft.Web.WebView2.Core
-
 ''' <summary>
 ''' The jobs of the two forms, each from the program's start. Needs a display (Xvfb here).
 ''' </summary>

@@ -4,7 +4,6 @@
 ' the members that taxiAppWeb calls.
 Imports System.ComponentModel
 Imports System.Drawing
-Imports System.Threading.Tasks
 Imports System.Windows.Forms
 Imports Microsoft.Web.WebView2.Core
 
