@@ -1,7 +1,14 @@
 Public Class frmMain
     Private fLoad As Boolean = False
-    Private Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ClosingAsync()
+    Private Async Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' The window stays until the browsing data is cleared, then closes; before the web view is
+        ' ready (fLoad False) there is no CoreWebView2 to clear.
+        If fLoad Then
+            e.Cancel = True
+            fLoad = False
+            Await ClosingAsync()
+            Me.Close()
+        End If
     End Sub
     Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim tPath As String = System.IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly.GetName().CodeBase)
@@ -97,9 +104,9 @@ Public Class frmMain
             PriceCheck()
         End If
     End Sub
-    Private Async Sub ClosingAsync()
+    Private Async Function ClosingAsync() As Task
         Await WebView21.CoreWebView2.Profile.ClearBrowsingDataAsync
-    End Sub
+    End Function
     Private Async Sub InitializeAsync()
         Await WebView21.EnsureCoreWebView2Async()
         WebView21.CoreWebView2.Settings.IsPasswordAutosaveEnabled = True
