@@ -16,15 +16,10 @@ Public Class ClassMainTests
     End Sub
 
     <Fact>
-    Public Sub StartFareCoversUpToStartDistance()
+    Public Sub StartFareThenAWholeStepForPartOfOne()
         SetTable(1096, 500, 255, 100)
         Assert.Equal(500, cMain.TaxiCostCheck(0, 1000))
         Assert.Equal(500, cMain.TaxiCostCheck(0, 1096))
-    End Sub
-
-    <Fact>
-    Public Sub PartOfAStepCostsAWholeStep()
-        SetTable(1096, 500, 255, 100)
         Assert.Equal(600, cMain.TaxiCostCheck(0, 1100))
         Assert.Equal(900, cMain.TaxiCostCheck(0, 2000))
     End Sub
