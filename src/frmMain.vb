@@ -18,8 +18,7 @@ Public Class frmMain
         LabPrice.Text = ""
         TextDistance.Text = ""
         cMain.InitLoad()
-        Dim disp As Integer = cMain.windowMax
-        If disp <> 0 Then
+        If cMain.windowMax <> 0 Then
             Me.WindowState = FormWindowState.Maximized
         Else
             Me.WindowState = FormWindowState.Normal

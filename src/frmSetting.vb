@@ -81,7 +81,7 @@ Public Class frmSetting
         End If
         '----------------------------
         'データの書き込み
-        iPath = cMain.MainPath & "INI\" & "main.ini"
+        iPath = cMain.MainPath & "INI\main.ini"
         For cnt As Integer = 0 To 1
             Dim sec As String = "Cost" & cnt.ToString
             cMain.IniWrite(iPath, sec, "Name", cMain.taxi_Name(cnt))
