@@ -41,7 +41,7 @@ Partial Class frmSetting
         Me.TextStartCost1 = New System.Windows.Forms.TextBox()
         Me.TextEndAdd1 = New System.Windows.Forms.TextBox()
         Me.TextEndCost1 = New System.Windows.Forms.TextBox()
-        Me.BtnUpdae = New System.Windows.Forms.Button()
+        Me.BtnUpdate = New System.Windows.Forms.Button()
         Me.BtnClose = New System.Windows.Forms.Button()
         Me.chWindowMax = New System.Windows.Forms.CheckBox()
         Me.SuspendLayout()
@@ -210,14 +210,14 @@ Partial Class frmSetting
         Me.TextEndCost1.Size = New System.Drawing.Size(100, 26)
         Me.TextEndCost1.TabIndex = 9
         '
-        'BtnUpdae
+        'BtnUpdate
         '
-        Me.BtnUpdae.Location = New System.Drawing.Point(158, 311)
-        Me.BtnUpdae.Name = "BtnUpdae"
-        Me.BtnUpdae.Size = New System.Drawing.Size(86, 38)
-        Me.BtnUpdae.TabIndex = 11
-        Me.BtnUpdae.Text = "登録"
-        Me.BtnUpdae.UseVisualStyleBackColor = True
+        Me.BtnUpdate.Location = New System.Drawing.Point(158, 311)
+        Me.BtnUpdate.Name = "BtnUpdate"
+        Me.BtnUpdate.Size = New System.Drawing.Size(86, 38)
+        Me.BtnUpdate.TabIndex = 11
+        Me.BtnUpdate.Text = "登録"
+        Me.BtnUpdate.UseVisualStyleBackColor = True
         '
         'BtnClose
         '
@@ -244,7 +244,7 @@ Partial Class frmSetting
         Me.ClientSize = New System.Drawing.Size(348, 361)
         Me.Controls.Add(Me.chWindowMax)
         Me.Controls.Add(Me.BtnClose)
-        Me.Controls.Add(Me.BtnUpdae)
+        Me.Controls.Add(Me.BtnUpdate)
         Me.Controls.Add(Me.TextEndCost1)
         Me.Controls.Add(Me.TextEndCost0)
         Me.Controls.Add(Me.TextEndAdd1)
@@ -295,7 +295,7 @@ Partial Class frmSetting
     Friend WithEvents TextStartCost1 As TextBox
     Friend WithEvents TextEndAdd1 As TextBox
     Friend WithEvents TextEndCost1 As TextBox
-    Friend WithEvents BtnUpdae As Button
+    Friend WithEvents BtnUpdate As Button
     Friend WithEvents BtnClose As Button
     Friend WithEvents chWindowMax As CheckBox
 End Class

@@ -55,7 +55,7 @@ Public Class frmSetting
         End If
     End Sub
 
-    Private Sub BtnUpdae_Click(sender As Object, e As EventArgs) Handles BtnUpdae.Click
+    Private Sub BtnUpdate_Click(sender As Object, e As EventArgs) Handles BtnUpdate.Click
         Dim iPath As String
         Dim mx As Integer
         '----------------------------
